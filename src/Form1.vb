@@ -45,8 +45,11 @@ Public Class Form1
             adj(rand.Next Mod adj.Length) & " " & _
             n1(rand.Next Mod n1.Length) & " " & _
             v2(rand.Next Mod v2.Length)
-        ''put the insult into the clipboard
-        Clipboard.SetDataObject(currentInsult.Text)
+        ''put the insult into the clipboard; while another program holds it open, skip this copy
+        Try
+            Clipboard.SetDataObject(currentInsult.Text)
+        Catch ex As System.Runtime.InteropServices.ExternalException
+        End Try
     End Sub
 
 
