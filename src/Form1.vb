@@ -36,7 +36,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Also called from Form1_Load. Next never returns a negative number, so Mod gives an index
-    ''' from 0 to Length - 1; with 17 adjectives a draw of 40 picks index 6.
+    ''' from 0 to Length - 1.
     ''' </summary>
     Private Sub changeTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles changeTimer.Tick
         rand = New Random()
